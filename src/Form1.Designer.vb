@@ -70,8 +70,8 @@ Partial Class Form1
         '
         'SeriesEpisodesBindingSource
         '
-        Me.SeriesEpisodesBindingSource.DataMember = "Series_Episodes"
         Me.SeriesEpisodesBindingSource.DataSource = Me.SeriesBindingSource
+        Me.SeriesEpisodesBindingSource.DataMember = "Series_Episodes"
         '
         'SeriesBindingSource
         '

@@ -893,3 +893,53 @@ Public Class bratatiaDataSet
         End Property
     End Class
 End Class
+
+Namespace bratatiaDataSetTableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class SeriesTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Public Property ClearBeforeFill() As Boolean = true
+        
+        Public Overridable Overloads Function Fill(ByVal dataTable As bratatiaDataSet.SeriesDataTable) As Integer
+            Return FillTable(dataTable, "SELECT Series, Description FROM Series", Me.ClearBeforeFill)
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class EpisodesTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Public Property ClearBeforeFill() As Boolean = true
+        
+        Public Overridable Overloads Function Fill(ByVal dataTable As bratatiaDataSet.EpisodesDataTable) As Integer
+            Return FillTable(dataTable, "SELECT EpID, Series, Episode, URL FROM Episodes", Me.ClearBeforeFill)
+        End Function
+    End Class
+    
+    Friend Module TableAdapterFill
+        
+        '''<summary>
+        '''Runs the select through MySql.Data on the bratatiaConnectionString of App.config;
+        '''with clearBeforeFill the table is emptied first, so a refill replaces its rows.
+        '''</summary>
+        Friend Function FillTable(ByVal dataTable As Global.System.Data.DataTable, ByVal selectText As String, ByVal clearBeforeFill As Boolean) As Integer
+            If (clearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim connectionString As String = Global.System.Configuration.ConfigurationManager.ConnectionStrings("bratatiaConnectionString").ConnectionString
+            Using adapter As Global.MySql.Data.MySqlClient.MySqlDataAdapter = New Global.MySql.Data.MySqlClient.MySqlDataAdapter(selectText, connectionString)
+                Return adapter.Fill(dataTable)
+            End Using
+        End Function
+    End Module
+End Namespace
